@@ -30,7 +30,7 @@ Public Class Form1
         lblDia.Text = dataAtual.Day
         lblMes.Text = dataAtual.Month
         lblAno.Text = dataAtual.Year
-        lblDiaSemana.Text = WeekdayName(Weekday(dataAtual), False, FirstDayOfWeek.System)
+        lblDiaSemana.Text = WeekdayName(Weekday(dataAtual), False, FirstDayOfWeek.Sunday)
         lblMesAno.Text = MonthName(dataAtual.Month, False)
 
         If Ano >= 18 Then
