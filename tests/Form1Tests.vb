@@ -32,7 +32,7 @@ Public Class Form1Tests
             Using form = Calcular(nascimento)
                 Dim hoje = Today
                 Assert.Equal((hoje - nascimento).Days.ToString(), Label(form, "lblDias"))
-                Assert.Equal((hoje.Year - 1990 - If(hoje < New Date(hoje.Year, 6, 20), 1, 0)).ToString(), Label(form, "lblidade"))
+                Assert.Equal((hoje.Year - nascimento.Year - If(hoje < New Date(hoje.Year, nascimento.Month, nascimento.Day), 1, 0)).ToString(), Label(form, "lblidade"))
                 Assert.InRange(Date.Parse(Label(form, "lblDiaHoje"), culture), Now.AddMinutes(-1), Now)
                 Assert.Equal(hoje.Day.ToString(), Label(form, "lblDia"))
                 Assert.Equal(hoje.Month.ToString(), Label(form, "lblMes"))
