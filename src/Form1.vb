@@ -5,7 +5,6 @@ Public Class Form1
         Dim dataAtual As Date
         Dim dias As Integer
         Dim Ano As Long
-        Dim v As Date
 
         dataAtual = Now
         'pega data atual
@@ -17,11 +16,10 @@ Public Class Form1
 
         'Faz o calculo sem dar erro caso mude a Data do computador
         Ano = DateDiff(DateInterval.Year, dn, Today, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
-        v = Today
         ' DateDiff counts year boundaries crossed, so subtract one until this year's birthday:
         ' born 31 Dec and checked on 1 Jan gives 1, corrected to 0. In non-leap years a 29 Feb
         ' birthday counts from 1 Mar.
-        If DateSerial(v.Year, dn.Month, dn.Day) > Today Then
+        If DateSerial(Today.Year, dn.Month, dn.Day) > Today Then
             Ano = Ano - 1
         End If
 
